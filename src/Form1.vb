@@ -2,6 +2,9 @@ Imports System.IO
 Public Class Form1
     Dim favsPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\8thNote"
     Dim favsFile As String = favsPath & "\favs.txt"
+    ' Read before InitializeComponent, whose NumericUpDown1.Value = 1 reaches the Zoom setting
+    ' through NumericUpDown1_ValueChanged.
+    Dim savedZoom As Integer = My.Settings.Zoom
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Fixes the design-time size as the floor so the window cannot be shrunk below the layout.
         Me.MinimumSize = New Size(Me.Width, Me.Height)
@@ -17,6 +20,7 @@ Public Class Form1
         ElseIf My.Settings.Database = 1 Then
             DatabaseSelector.SelectedIndex = 1
         End If
+        NumericUpDown1.Value = savedZoom
         RichTextBox1.ZoomFactor = My.Settings.Zoom
 
         'Create file & directory if they do not exist already

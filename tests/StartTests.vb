@@ -1,31 +1,38 @@
 Imports System.IO
-Imports System.Reflection
 
 Public Class StartTests
 
-    Private Shared Function Started() As Form1
-        Dim app As New _8th_Note.My.MyApplication()
-        Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-        app.GetType().GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
-        Dim form As Form1 = DirectCast(app.GetType().GetProperty("MainForm", flags).GetValue(app), Form1)
-        form.Show()
-        Return form
-    End Function
+    <Fact>
+    Public Sub TheStartCreatesTheFavouritesFileAndSavesTheSettingsOnExit()
+        If Directory.Exists(FavsFolder) Then Directory.Delete(FavsFolder, True)
+        Dim openBefore As List(Of Form1) = Application.OpenForms.OfType(Of Form1)().ToList()
+        Using timer As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler timer.Tick,
+                Sub()
+                    Dim form As Form1 = Application.OpenForms.OfType(Of Form1)().Except(openBefore).FirstOrDefault()
+                    If form Is Nothing Then Return
+                    timer.Stop()
+                    form.NumericUpDown1.Value = 3
+                    form.Close()
+                End Sub
+            timer.Start()
+            _8th_Note.My.MyApplication.Main({})
+        End Using
+        Assert.Equal("", File.ReadAllText(FavsFile))
+        _8th_Note.My.Settings.Reload()
+        Assert.Equal(3, _8th_Note.My.Settings.Zoom)
+    End Sub
 
     <Fact>
-    Public Sub StartCreatesTheFavouritesFileListsItAndShowsTheSavedDatabase()
-        If Directory.Exists(FavsFolder) Then Directory.Delete(FavsFolder, True)
+    Public Sub Form1ListsTheFavouritesAndShowsTheSavedSettings()
         _8th_Note.My.Settings.Database = 0
+        _8th_Note.My.Settings.Zoom = 3
         _8th_Note.My.Settings.Save()
-        Dim form As Form1 = Started()
-        Assert.True(File.Exists(FavsFile))
-        Assert.Equal(0, form.ListBox1.Items.Count)
-        form.Close()
-
-        File.WriteAllLines(FavsFile, {"Let It Grow by Midnight Orchard", "Sunday's Tune (Live) by Copper Kettle"})
-        form = Started()
+        Dim form As Form1 = ShowForm("Let It Grow by Midnight Orchard", "Sunday's Tune (Live) by Copper Kettle")
         Assert.Equal({"Let It Grow by Midnight Orchard", "Sunday's Tune (Live) by Copper Kettle"}, form.ListBox1.Items.Cast(Of String)())
         Assert.Equal("Songlyrics.com", form.DatabaseSelector.Text)
+        Assert.Equal(3D, form.NumericUpDown1.Value)
+        Assert.Equal(3.0F, form.RichTextBox1.ZoomFactor)
         form.Close()
     End Sub
 End Class
