@@ -30,8 +30,14 @@ Friend Module Harness
         Return folder
     End Function
 
-    ''' <summary>Form1 shown as the program shows it, with these favourites in favs.txt.</summary>
+    ''' <summary>
+    ''' Form1 shown as the program shows it, with these favourites in favs.txt; the forms a failed
+    ''' test left open are closed first.
+    ''' </summary>
     Function ShowForm(ParamArray favourites As String()) As Form1
+        For Each leftOver As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            leftOver.Close()
+        Next
         Directory.CreateDirectory(FavsFolder)
         File.WriteAllLines(FavsFile, favourites)
         Dim form As New Form1()
