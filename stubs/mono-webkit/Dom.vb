@@ -12,14 +12,12 @@ Namespace Mono.WebKit
 
     ''' <summary>The page last downloaded, as the engine's IDocument.</summary>
     Friend Class Page
-        Public Url As String = "about:blank"
         Public Html As String = ""
         Public ReadOnly Document As IDocument
 
         Public Sub New()
             Document = ServedMembers.Serve(Of IDocument)(New Dictionary(Of String, Func(Of Object(), Object)) From {
-                {"GetElementById", Function(args) GetElementById(CStr(args(0)))},
-                {"get_Url", Function(args) Url}})
+                {"GetElementById", Function(args) GetElementById(CStr(args(0)))}})
         End Sub
 
         ''' <summary>
@@ -44,8 +42,7 @@ Namespace Mono.WebKit
             Dim content As String = Html.Substring(start.Index + start.Length, contentEnd - start.Index - start.Length)
             Dim inner As String = Regex.Replace(content, "<(/?)(\w+)([^>]*?)\s*/?>", Function(m) "<" & m.Groups(1).Value & m.Groups(2).Value.ToUpperInvariant() & m.Groups(3).Value & ">")
             Return ServedMembers.Serve(Of IElement)(New Dictionary(Of String, Func(Of Object(), Object)) From {
-                {"get_InnerHTML", Function(args) inner},
-                {"get_TagName", Function(args) start.Groups(1).Value.ToUpperInvariant()}})
+                {"get_InnerHTML", Function(args) inner}})
         End Function
     End Class
 

@@ -57,7 +57,6 @@ Namespace Mono.WebKit
             Dim client As New WebClient()
             AddHandler client.DownloadStringCompleted,
                 Sub(sender, e)
-                    Page.Url = url
                     Page.Html = If(e.Error Is Nothing, e.Result, "")
                     client.Dispose()
                     If LoadFinished IsNot Nothing Then LoadFinished(Proxy.GetTransparentProxy(), New LoadFinishedEventArgs(url))
