@@ -49,20 +49,20 @@ Public Class Form1
         If My.Computer.Network.IsAvailable Then  'If there is an Internet connection
             If Not SongTB.Text = "" And Not ArtistTB.Text = "" Then  'If both textboxes are not empty
                 If My.Settings.Database = 1 Then
-                    ' Song comes before artist here, with spaces as "+", e.g. "Let It Be" by "The
-                    ' Beatles" gives lyrics/Let+It+Be/The+Beatles.
+                    ' Song comes before artist here, URL-encoded with spaces as "+", e.g. "Let It Be"
+                    ' by "The Beatles" gives lyrics/Let+It+Be/The+Beatles.
                     Dim link As String = "http://www.viewlyrics.com/lyrics/"
-                    link += SongTB.Text.Replace(" ", "+")
+                    link += System.Net.WebUtility.UrlEncode(SongTB.Text)
                     link += "/"
-                    link += ArtistTB.Text.Replace(" ", "+")
+                    link += System.Net.WebUtility.UrlEncode(ArtistTB.Text)
                     WebBrowser1.Navigate(link)
                 ElseIf My.Settings.Database = 0 Then
-                    ' Artist comes before song here, with spaces, apostrophes and brackets as "-",
-                    ' e.g. "Don't Stop" by "Queen" gives Queen/Don-t-Stop-lyrics.
+                    ' Artist comes before song here, with spaces, apostrophes and brackets as "-" and
+                    ' the rest URL-encoded, e.g. "Don't Stop" by "Queen" gives Queen/Don-t-Stop-lyrics.
                     Dim link As String = "http://www.songlyrics.com/"
-                    link += ArtistTB.Text.Replace(" ", "-").Replace("'", "-").Replace("(", "-").Replace(")", "-")
+                    link += System.Net.WebUtility.UrlEncode(ArtistTB.Text.Replace(" ", "-").Replace("'", "-").Replace("(", "-").Replace(")", "-"))
                     link += "/"
-                    link += SongTB.Text.Replace(" ", "-").Replace("'", "-").Replace("(", "-").Replace(")", "-")
+                    link += System.Net.WebUtility.UrlEncode(SongTB.Text.Replace(" ", "-").Replace("'", "-").Replace("(", "-").Replace(")", "-"))
                     link += "-lyrics"
                     WebBrowser1.Navigate(link)
                 End If
@@ -138,14 +138,14 @@ Public Class Form1
             Dim artist As String
             Dim fullSelectedItem As String = ListBox1.SelectedItem
             ' An entry with no song or artist gives fewer than two parts. A title that itself
-            ' contains " by " splits into extra parts, and only the first two are used.
+            ' contains " by " splits into extra parts, so the artist is the last part.
             Dim parts As String() = fullSelectedItem.Split(New String() {" by "}, StringSplitOptions.RemoveEmptyEntries)
             If parts.Length < 2 Then
                 MsgBox("There is no song to load!")
                 Exit Sub
             End If
-            Dim song As String = parts(0)
-            artist = parts(1)
+            Dim song As String = String.Join(" by ", parts, 0, parts.Length - 1)
+            artist = parts(parts.Length - 1)
             SongTB.Text = song
             ArtistTB.Text = artist
             MsgBox("Successfully loaded " & ListBox1.SelectedItem & "!")

@@ -16,7 +16,7 @@ Public Class FavouritesTests
 
     <Fact>
     Public Sub LoadSongAndDoubleClickFillTheSearchBoxes()
-        Dim form As Form1 = ShowForm("Let It Grow by Midnight Orchard", "Sunday's Tune (Live) by Copper Kettle")
+        Dim form As Form1 = ShowForm("Let It Grow by Midnight Orchard", "Sunday's Tune (Live) by Copper Kettle", "Waiting by the Door by Copper Kettle")
         form.ListBox1.SelectedIndex = 0
         Assert.Equal({"Successfully loaded Let It Grow by Midnight Orchard!"}, Messages(Sub() Click(form.LoadSelectedBtn)))
         Assert.Equal("Let It Grow", form.SongTB.Text)
@@ -30,6 +30,12 @@ Public Class FavouritesTests
                      Send(form.ListBox1, ButtonUp, 0, 5, secondItem.Y + 2)
                  End Sub)
         Assert.Equal("Sunday's Tune (Live)", form.SongTB.Text)
+        Assert.Equal("Copper Kettle", form.ArtistTB.Text)
+
+        'The artist follows the last " by ", as the title may hold one.
+        form.ListBox1.SelectedIndex = 2
+        Messages(Sub() Click(form.LoadSelectedBtn))
+        Assert.Equal("Waiting by the Door", form.SongTB.Text)
         Assert.Equal("Copper Kettle", form.ArtistTB.Text)
         form.Close()
     End Sub

@@ -25,6 +25,11 @@ Public Class SearchTests
         Dim lines As String() = form.RichTextBox1.Text.Split({vbLf, vbCr}, StringSplitOptions.RemoveEmptyEntries)
         Assert.Equal({"Grey clouds over the harbour town", "Don't stop the rain from falling down", "Every puddle holds a little sky"}, lines)
         Assert.DoesNotContain("<BR>", form.RichTextBox1.Text)
+        'A question mark or an ampersand is part of the name, not of the address.
+        form.SongTB.Text = "Where To?"
+        form.ArtistTB.Text = "Salt & Lime"
+        Loaded(form, Sub() Click(form.SearchBtn))
+        Assert.StartsWith("Pack a bag and leave the key", form.RichTextBox1.Text)
         form.Close()
     End Sub
 
