@@ -1,6 +1,3 @@
-Imports System.Drawing.Drawing2D
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' Byte-backed; an unassigned field defaults to None, the zero value.
 ''' </summary>
