@@ -135,7 +135,6 @@ Public Class Form1
     End Sub
     Private Sub LoadItem()
         If ListBox1.SelectedIndex >= 0 Then
-            Dim artist As String
             Dim fullSelectedItem As String = ListBox1.SelectedItem
             ' An entry with no song or artist gives fewer than two parts. A title that itself
             ' contains " by " splits into extra parts, so the artist is the last part.
@@ -144,10 +143,8 @@ Public Class Form1
                 MsgBox("There is no song to load!")
                 Exit Sub
             End If
-            Dim song As String = String.Join(" by ", parts, 0, parts.Length - 1)
-            artist = parts(parts.Length - 1)
-            SongTB.Text = song
-            ArtistTB.Text = artist
+            SongTB.Text = String.Join(" by ", parts, 0, parts.Length - 1)
+            ArtistTB.Text = parts(parts.Length - 1)
             MsgBox("Successfully loaded " & ListBox1.SelectedItem & "!")
         Else
             MsgBox("There is no song to load!")
