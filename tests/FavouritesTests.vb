@@ -61,4 +61,13 @@ Public Class FavouritesTests
         Assert.Equal({""}, form.ListBox1.Items.Cast(Of String)())
         form.Close()
     End Sub
+
+    <Fact>
+    Public Sub ClickingUpdateListShowsLinesWrittenOutsideTheProgram()
+        Dim form As Form1 = ShowForm("Let It Grow by Midnight Orchard")
+        File.AppendAllText(FavsFile, "Sunday's Tune (Live) by Copper Kettle" & Environment.NewLine)
+        Click(form.UpdateListBtn)
+        Assert.Equal({"Let It Grow by Midnight Orchard", "Sunday's Tune (Live) by Copper Kettle"}, form.ListBox1.Items.Cast(Of String)())
+        form.Close()
+    End Sub
 End Class

@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class ThemeTests
 
     <Fact>
@@ -32,15 +30,6 @@ Public Class ThemeTests
         Assert.Equal(_8th_Note.MouseState.None, button.State)
         button.Enabled = False
         Assert.Equal(_8th_Note.MouseState.Block, button.State)
-        form.Close()
-    End Sub
-
-    <Fact>
-    Public Sub ClickingUpdateListShowsLinesWrittenOutsideTheProgram()
-        Dim form As Form1 = ShowForm("Let It Grow by Midnight Orchard")
-        File.AppendAllText(FavsFile, "Sunday's Tune (Live) by Copper Kettle" & Environment.NewLine)
-        Click(form.UpdateListBtn)
-        Assert.Equal({"Let It Grow by Midnight Orchard", "Sunday's Tune (Live) by Copper Kettle"}, form.ListBox1.Items.Cast(Of String)())
         form.Close()
     End Sub
 End Class
